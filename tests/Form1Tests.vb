@@ -13,6 +13,16 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ' Runs the message loop until the browser's load under way ends.
+    Private Shared Sub WaitForLoad(form As f_book.Form1)
+        Dim loaded = False
+        AddHandler form.WebBrowser1.DocumentCompleted, Sub() loaded = True
+        Dim timeout = Date.Now.AddSeconds(10)
+        Do Until loaded OrElse Date.Now > timeout
+            Application.DoEvents()
+        Loop
+    End Sub
+
     <Fact>
     Public Sub StartOpensForm1WithItsTabs()
         Using form = StartForm1()
@@ -23,6 +33,29 @@ Public Class Form1Tests
             Assert.NotNull(form.XtraTabControl1.ImageList.Images(0))
             Assert.Equal(New TabPage() {form.XtraTabPage2, form.XtraTabPage1, form.XtraTabPage3, form.XtraTabPage4}, form.XtraTabControl1.TabPages.Cast(Of TabPage)())
             Assert.Equal(16, form.Icon.Width)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NavigationNamesTheTabAndLabel()
+        Using form = StartForm1()
+            WaitForLoad(form)
+            Assert.Equal("Facebook - /", form.XtraTabControl1.SelectedTabPage.Text)
+            Assert.Equal("ALPHA RELEASE 0.3 - http://facebook.com/", form.KryptonLabel1.Text)
+            form.WebBrowser1.Navigate("http://facebook.com/groups/feed")
+            WaitForLoad(form)
+            Assert.Equal("Facebook - /groups/feed", form.XtraTabControl1.SelectedTabPage.Text)
+            Assert.Equal("ALPHA RELEASE 0.3 - http://facebook.com/groups/feed", form.KryptonLabel1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProgressStepsWrapsAndEmpties()
+        Using form = StartForm1()
+            Dim values As New List(Of Integer)
+            AddHandler form.WebBrowser1.ProgressChanged, Sub() values.Add(form.ProgressBar1.Value)
+            WaitForLoad(form)
+            Assert.Equal({10, 20, 30, 40, 50, 60, 70, 80, 90, 100, 0, 10, 20, 30, 40, 50, 60, 70, 80, 0}, values)
         End Using
     End Sub
 End Class
