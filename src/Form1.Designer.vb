@@ -25,6 +25,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MemoExEdit1 = New DevExpress.XtraEditors.MemoExEdit()
         Me.DropDownButton1 = New DevExpress.XtraEditors.DropDownButton()
+        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
         Me.XtraTabControl1 = New DevExpress.XtraTab.XtraTabControl()
         Me.XtraTabPage2 = New DevExpress.XtraTab.XtraTabPage()
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
@@ -56,6 +57,15 @@ Partial Class Form1
         Me.DropDownButton1.Size = New System.Drawing.Size(135, 20)
         Me.DropDownButton1.TabIndex = 1
         Me.DropDownButton1.Text = "HOME"
+        '
+        'SimpleButton1
+        '
+        Me.SimpleButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SimpleButton1.Location = New System.Drawing.Point(868, 12)
+        Me.SimpleButton1.Name = "SimpleButton1"
+        Me.SimpleButton1.Size = New System.Drawing.Size(135, 20)
+        Me.SimpleButton1.TabIndex = 3
+        Me.SimpleButton1.Text = "NEW SESSION"
         '
         'XtraTabControl1
         '
@@ -131,6 +141,7 @@ Partial Class Form1
         Me.Controls.Add(Me.KryptonLabel1)
         Me.Controls.Add(Me.MemoExEdit1)
         Me.Controls.Add(Me.DropDownButton1)
+        Me.Controls.Add(Me.SimpleButton1)
         Me.Controls.Add(Me.XtraTabControl1)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -146,6 +157,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents MemoExEdit1 As DevExpress.XtraEditors.MemoExEdit
     Friend WithEvents DropDownButton1 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser

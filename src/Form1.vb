@@ -2,7 +2,7 @@ Imports DevExpress
 
 Public Class Form1
 
-    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
         XtraTabControl1.TabPages.Add("New Session")
 
 

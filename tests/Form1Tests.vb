@@ -58,4 +58,14 @@ Public Class Form1Tests
             Assert.Equal({10, 20, 30, 40, 50, 60, 70, 80, 90, 100, 0, 10, 20, 30, 40, 50, 60, 70, 80, 0}, values)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NewSessionAddsATab()
+        Using form = StartForm1()
+            form.SimpleButton1.PerformClick()
+            form.SimpleButton1.PerformClick()
+            Assert.Equal({"FACEBOOK - LOADING", "XtraTabPage1", "XtraTabPage3", "XtraTabPage4", "New Session", "New Session"},
+                         form.XtraTabControl1.TabPages.Cast(Of TabPage)().Select(Function(page) page.Text))
+        End Using
+    End Sub
 End Class

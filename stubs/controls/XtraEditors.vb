@@ -8,6 +8,10 @@ Imports DevExpress.XtraEditors.Controls
 
 Namespace DevExpress.XtraEditors
 
+    Public Class SimpleButton
+        Inherits Button
+    End Class
+
     Public Class DropDownButton
         Inherits Button
     End Class
