@@ -32,7 +32,7 @@ Public Class Form1Tests
             Assert.Equal(0, form.XtraTabPage2.ImageIndex)
             Assert.NotNull(form.XtraTabControl1.ImageList.Images(0))
             Assert.Equal(New TabPage() {form.XtraTabPage2, form.XtraTabPage1, form.XtraTabPage3, form.XtraTabPage4}, form.XtraTabControl1.TabPages.Cast(Of TabPage)())
-            Assert.Equal(16, form.Icon.Width)
+            Assert.NotSame(New Form().Icon, form.Icon)
         End Using
     End Sub
 
