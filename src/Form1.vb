@@ -11,7 +11,7 @@ Public Class Form1
     Private Sub WebBrowser1_Navigated(sender As System.Object, e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated
 
 
-        XtraTabControl1.SelectedTabPage.Text = "Facebook - " + WebBrowser1.Url.AbsolutePath
+        XtraTabPage2.Text = "Facebook - " + WebBrowser1.Url.AbsolutePath
 
         KryptonLabel1.Text = "ALPHA RELEASE 0.3 - " + WebBrowser1.Url.AbsoluteUri
 

@@ -42,9 +42,11 @@ Public Class Form1Tests
             WaitForLoad(form)
             Assert.Equal("Facebook - /", form.XtraTabControl1.SelectedTabPage.Text)
             Assert.Equal("ALPHA RELEASE 0.3 - http://facebook.com/", form.KryptonLabel1.Text)
+            form.XtraTabControl1.SelectedTabPage = form.XtraTabPage1
             form.WebBrowser1.Navigate("http://facebook.com/groups/feed")
             WaitForLoad(form)
-            Assert.Equal("Facebook - /groups/feed", form.XtraTabControl1.SelectedTabPage.Text)
+            Assert.Equal("Facebook - /groups/feed", form.XtraTabPage2.Text)
+            Assert.Equal("XtraTabPage1", form.XtraTabPage1.Text)
             Assert.Equal("ALPHA RELEASE 0.3 - http://facebook.com/groups/feed", form.KryptonLabel1.Text)
         End Using
     End Sub
