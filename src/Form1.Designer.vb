@@ -45,7 +45,7 @@ Partial Class Form1
         Me.MemoExEdit1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.MemoExEdit1.Location = New System.Drawing.Point(1144, 12)
         Me.MemoExEdit1.Name = "MemoExEdit1"
-        Me.MemoExEdit1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(CType(-5, DevExpress.XtraEditors.Controls.ButtonPredefines))})
+        Me.MemoExEdit1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.DropDown)})
         Me.MemoExEdit1.Size = New System.Drawing.Size(133, 20)
         Me.MemoExEdit1.TabIndex = 0
         '
